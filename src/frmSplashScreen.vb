@@ -1,0 +1,2 @@
+Public Class frmSplashScreen
+End Class
