@@ -21,7 +21,9 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateSplashScreen()
-            Me.SplashScreen = Global.Wsuster.frmSplashScreen
+            If My.Settings.ShowSplashScreen Then
+                Me.SplashScreen = Global.Wsuster.frmSplashScreen
+            End If
         End Sub
     End Class
 End Namespace
