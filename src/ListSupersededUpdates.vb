@@ -7,7 +7,6 @@ Module ListSupersededUpdates
 
     Function GetProducts() As Microsoft.UpdateServices.Administration.UpdateCategoryCollection
         Try
-            Dim proxy As New AdminProxy()
             Dim updateServer As IUpdateServer = AdminProxy.GetUpdateServer
             GetProducts = updateServer.GetUpdateCategories
         Catch e As Exception
@@ -18,7 +17,6 @@ Module ListSupersededUpdates
 
     Function GetClassifications() As UpdateClassificationCollection
         Try
-            Dim proxy As New AdminProxy()
             Dim updateServer As IUpdateServer = AdminProxy.GetUpdateServer
 
             GetClassifications = updateServer.GetUpdateClassifications()
@@ -30,7 +28,6 @@ Module ListSupersededUpdates
 
     Function GetComputerTargetGroups() As ComputerTargetGroupCollection
         Try
-            Dim proxy As New AdminProxy()
             Dim updateServer As IUpdateServer = AdminProxy.GetUpdateServer
 
             GetComputerTargetGroups = updateServer.GetComputerTargetGroups
@@ -47,7 +44,6 @@ Module ListSupersededUpdates
             ByVal flgPreviousRevisions As Boolean, _
             ByVal flgExpired As Boolean) As UpdateCollection
         Try
-            Dim proxy As New AdminProxy()
             Dim searchresults As New UpdateCollection()
             Dim flgAdd As Boolean
             Dim updateServer As IUpdateServer = AdminProxy.GetUpdateServer
