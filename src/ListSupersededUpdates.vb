@@ -55,31 +55,31 @@ Module ListSupersededUpdates
                                                                       DateTime.MaxValue, _
                                                                       UpdateCategories, _
                                                                       UpdateClassifications)
-            Dim upupdate As IUpdate
-            For Each supdate As IUpdate In updates
+            Dim revision As IUpdate
+            For Each update As IUpdate In updates
                 flgAdd = False
                 ' The ElseIf chain adds an update at most once even when it matches several flags.
                 ' Current means both latest revision and published.
-                If flgSuperseded And supdate.IsSuperseded Then
+                If flgSuperseded And update.IsSuperseded Then
                     flgAdd = True
-                ElseIf flgExpired And supdate.PublicationState = PublicationState.Expired Then
+                ElseIf flgExpired And update.PublicationState = PublicationState.Expired Then
                     flgAdd = True
-                ElseIf flgCurrent And supdate.IsLatestRevision And supdate.PublicationState = PublicationState.Published Then
+                ElseIf flgCurrent And update.IsLatestRevision And update.PublicationState = PublicationState.Published Then
                     flgAdd = True
                 End If
                 ' This runs regardless of flgAdd, so older revisions are listed even when the
                 ' published update itself is not. They come before it in the results.
-                If supdate.PublicationState = PublicationState.Published And flgPreviousRevisions And supdate.HasEarlierRevision Then
-                    Dim urevisions As UpdateCollection = supdate.GetRelatedUpdates(UpdateRelationship.UpdatesAreRevisionsOfThisUpdate)
+                If update.PublicationState = PublicationState.Published And flgPreviousRevisions And update.HasEarlierRevision Then
+                    Dim revisions As UpdateCollection = update.GetRelatedUpdates(UpdateRelationship.UpdatesAreRevisionsOfThisUpdate)
 
-                    For Each upupdate In urevisions
-                        If Not upupdate.IsLatestRevision Then
+                    For Each revision In revisions
+                        If Not revision.IsLatestRevision Then
                             ' A failed Add is reported and skipped, so one bad revision does not
                             ' end the search.
                             Try
-                                searchresults.Add(upupdate)
+                                searchresults.Add(revision)
                             Catch e As Exception
-                                MsgBox("ERROR REVISION: " & upupdate.Title & " " & e.Message)
+                                MsgBox("ERROR REVISION: " & revision.Title & " " & e.Message)
                             End Try
                         End If
                     Next
@@ -88,9 +88,9 @@ Module ListSupersededUpdates
                 If flgAdd Then
                     ' The update itself gets the same handling: report the failure and continue.
                     Try
-                        searchresults.Add(supdate)
+                        searchresults.Add(update)
                     Catch e As Exception
-                        MsgBox("ERROR MAIN: " & supdate.Title & " " & e.Message)
+                        MsgBox("ERROR MAIN: " & update.Title & " " & e.Message)
                     End Try
                 End If
             Next
